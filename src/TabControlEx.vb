@@ -1,4 +1,52 @@
 ''' <summary>
+''' TabControl whose tabs can be put in a new order by dragging one onto another with the left button.
+''' </summary>
+Public Class TabControlEx
+    Inherits TabControl
+
+    Private m_DragTab As TabPage
+
+    Public Property SortTabDragDrop As Boolean
+
+    Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
+        m_DragTab = Nothing
+        If SortTabDragDrop AndAlso e.Button = MouseButtons.Left Then
+            For i As Integer = 0 To TabPages.Count - 1
+                If GetTabRect(i).Contains(e.Location) Then m_DragTab = TabPages(i)
+            Next
+        End If
+        MyBase.OnMouseDown(e)
+    End Sub
+
+    Protected Overrides Sub OnMouseMove(ByVal e As MouseEventArgs)
+        MyBase.OnMouseMove(e)
+        If m_DragTab IsNot Nothing AndAlso e.Button = MouseButtons.Left AndAlso Not GetTabRect(TabPages.IndexOf(m_DragTab)).Contains(e.Location) Then
+            DoDragDrop(m_DragTab, DragDropEffects.Move)
+            m_DragTab = Nothing
+        End If
+    End Sub
+
+    Protected Overrides Sub OnDragOver(ByVal e As DragEventArgs)
+        MyBase.OnDragOver(e)
+        If m_DragTab IsNot Nothing Then e.Effect = DragDropEffects.Move
+    End Sub
+
+    Protected Overrides Sub OnDragDrop(ByVal e As DragEventArgs)
+        MyBase.OnDragDrop(e)
+        If m_DragTab Is Nothing Then Exit Sub
+        Dim pt As Point = PointToClient(New Point(e.X, e.Y))
+        For i As Integer = 0 To TabPages.Count - 1
+            If GetTabRect(i).Contains(pt) AndAlso TabPages(i) IsNot m_DragTab Then
+                TabPages.Remove(m_DragTab)
+                TabPages.Insert(i, m_DragTab)
+                SelectedTab = m_DragTab
+                Exit For
+            End If
+        Next
+    End Sub
+End Class
+
+''' <summary>
 ''' Tab strip whose pages are WebTabPage instances, with the last page kept as the "+" tab that
 ''' opens new pages.
 ''' </summary>

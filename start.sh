@@ -1,0 +1,7 @@
+#!/usr/bin/env bash
+# Builds draviTix and starts it under Xvfb with a screen large enough for its main window.
+# Arguments go to the program: the last one is the URL it opens first.
+cd "$(dirname "$0")" || exit 1
+dotnet build src/draviTix.vbproj -nologo -v q || exit 1
+cd src/bin/Debug/net48 || exit 1
+xvfb-run -a -s "-screen 0 1280x1024x24" mono draviTix.exe "$@"
