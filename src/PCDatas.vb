@@ -31,9 +31,9 @@ Partial Public Class PCDatas
 
             Dim doc As HtmlDocument = ndb.Document
 
-            ' Starts at -2 so the first two Y4 cells are skipped and the third maps to Eqs(0),
-            ' STR. Eqs must stay in the page's cell order.
-            Dim EqK As Integer = -2
+            ' Counted up before the check, so starting at -3 skips the first two Y4 cells and the
+            ' third maps to Eqs(0), STR. Eqs must stay in the page's cell order.
+            Dim EqK As Integer = -3
             Dim ixx As Integer = 0
 
             Dim ndr As PCDataRow

@@ -14,12 +14,14 @@ Friend Module UI
     End Function
 
     ''' <summary>
-    ''' A new current folder and an empty data set, as on a first start of the program.
+    ''' A new current folder with the data file the program ships, and an empty data set, as on a
+    ''' first start of the program.
     ''' </summary>
     Sub NewFolder()
         Dim dir As String = Path.Combine(Path.GetTempPath(), "draviTix.Tests", Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(dir)
         Environment.CurrentDirectory = dir
+        IO.File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "draviTixData.xml"), "draviTixData.xml")
         PCDatas.getInstance.Clear()
     End Sub
 
@@ -33,6 +35,20 @@ Friend Module UI
         frm.Show()
         Application.DoEvents()
         Return frm
+    End Function
+
+    ''' <summary>
+    ''' Raises the control's KeyDown for the key, as typing it does.
+    ''' </summary>
+    Sub Press(ByVal control As Control, ByVal key As Keys)
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, {New KeyEventArgs(key)})
+    End Sub
+
+    ''' <summary>
+    ''' Waits until the tab's page has loaded from url.
+    ''' </summary>
+    Function Loaded(ByVal tab As WebTabPage, ByVal url As String) As Boolean
+        Return WaitFor(Function() Not tab.WebBrowser.IsBusy AndAlso tab.WebBrowser.Url IsNot Nothing AndAlso tab.WebBrowser.Url.AbsoluteUri = url)
     End Function
 
     Function WaitFor(ByVal done As Func(Of Boolean), Optional ByVal seconds As Integer = 15) As Boolean
