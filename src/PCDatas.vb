@@ -381,7 +381,7 @@ Partial Public Class PCDatas
 
             Dim ndbc As New WebBrowser
 
-            If ndbList.ContainsKey(ndr.Eno) = False Then
+            If ndbList.ContainsKey(day & Chr(9) & ndr.Eno) = False Then
                 For Each tn In doc.GetElementsByTagName("TABLE")
                     If tn.GetAttribute("className") = "BGB" Then
                         ndbc.Navigate(New Uri("about:blank"))

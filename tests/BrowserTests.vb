@@ -34,12 +34,12 @@ Public Class BrowserTests
             Dim tab As WebTabPage = frm.TabControl1.TabPages(0)
             Assert.True(Loaded(tab, "http://lisge.com/bridatia/"))
             frm.cbURL.Text = "http://lisge.com/bridatia/r/k/k1.html"
-            Press(frm.cbURL, Keys.Enter)
+            Fire(frm.cbURL, "OnKeyDown", New KeyEventArgs(Keys.Enter))
             Assert.True(Loaded(tab, "http://lisge.com/bridatia/r/k/k1.html"))
             Assert.True(WaitFor(Function() tab.Text = "ENo.1 アルマ・"))
 
             frm.cbURL.Text = "ブリダティア"
-            Press(frm.cbURL, Keys.Enter)
+            Fire(frm.cbURL, "OnKeyDown", New KeyEventArgs(Keys.Enter))
             Assert.True(Loaded(tab, "https://www.google.co.jp/search?q=" & Uri.EscapeDataString("ブリダティア")))
         Finally
             frm.Close()

@@ -38,10 +38,25 @@ Friend Module UI
     End Function
 
     ''' <summary>
-    ''' Raises the control's KeyDown for the key, as typing it does.
+    ''' Raises an event of a control through its On... method, as the user's key or mouse does.
     ''' </summary>
-    Sub Press(ByVal control As Control, ByVal key As Keys)
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, {New KeyEventArgs(key)})
+    Sub Fire(ByVal target As Object, ByVal onEvent As String, ByVal e As EventArgs)
+        target.GetType().GetMethod(onEvent, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(target, {e})
+    End Sub
+
+    ''' <summary>
+    ''' Answers the next dialog of type T once it shows, while the caller waits in ShowDialog.
+    ''' </summary>
+    Sub OnDialog(Of T As Form)(ByVal answer As Action(Of T))
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick,
+            Sub()
+                Dim dlg As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
+                If dlg Is Nothing Then Return
+                timer.Dispose()
+                answer(dlg)
+            End Sub
+        timer.Start()
     End Sub
 
     ''' <summary>
