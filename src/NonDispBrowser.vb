@@ -7,7 +7,7 @@ Public Class NonDispBrowser
 
     Private WebBrowerCtrl As WebBrowserControler
     Private done As Boolean: '// Flag for completion of page loading
-    Private timeout As TimeSpan: '// Timeout value
+    Private timeout As TimeSpan = TimeSpan.FromSeconds(10): '// Timeout value
 
 
     '// Notification of document completed

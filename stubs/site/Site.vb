@@ -1,8 +1,8 @@
 ' Stand-in for the game's web servers, which no run or test may reach. A small HTTP server on
 ' 127.0.0.1 that the browser engine reaches as its http proxy (http_proxy): it answers any host and
-' path from a folder laid out as <folder>/<host>/<path>, a path ending in "/" as its index.html and a
-' query as part of the file name (<path>?<query>), 404 for a page it doesn't have, and prints one line
-' per request with the full URL it was asked for.
+' path from a folder laid out as <folder>/<host>/<path>, a path ending in "/" as its index.html, a
+' query as part of the file name (<path>?<query>) where there is such a file, 404 for a page it doesn't
+' have, and prints one line per request with the full URL it was asked for.
 ' Usage: GameSite.exe <folder> <port>
 Imports System.IO
 Imports System.Net
@@ -43,7 +43,7 @@ Public Module Site
             If Uri.TryCreate(target, UriKind.Absolute, url) AndAlso request(0) <> "CONNECT" Then
                 Dim file As String = Path.Combine(folder, url.Host, Uri.UnescapeDataString(url.AbsolutePath).TrimStart("/"c))
                 If file.EndsWith("/") OrElse Directory.Exists(file) Then file = Path.Combine(file, "index.html")
-                file &= Uri.UnescapeDataString(url.Query)
+                If IO.File.Exists(file & Uri.UnescapeDataString(url.Query)) Then file &= Uri.UnescapeDataString(url.Query)
                 If IO.File.Exists(file) Then body = IO.File.ReadAllBytes(file)
             End If
             Dim head As String
