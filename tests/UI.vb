@@ -14,21 +14,24 @@ Friend Module UI
     End Function
 
     ''' <summary>
-    ''' A new current folder with the data file the program ships, and an empty data set, as on a
-    ''' first start of the program.
+    ''' A new current folder with the data file the program ships, as on a first start of the program.
     ''' </summary>
     Sub NewFolder()
         Dim dir As String = Path.Combine(Path.GetTempPath(), "draviTix.Tests", Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(dir)
         Environment.CurrentDirectory = dir
         IO.File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "draviTixData.xml"), "draviTixData.xml")
-        PCDatas.getInstance.Clear()
     End Sub
 
     ''' <summary>
-    ''' Starts Form1 again in the current folder, as a restart of the program does.
+    ''' Starts Form1 in the current folder with an empty data set and page cache, as a (re)start of
+    ''' the program does.
     ''' </summary>
     Function ShowForm1(ByVal ParamArray args() As String) As Form1
+        PCDatas.getInstance.Clear()
+        For Each cache As String In {"ndbList", "PCDataList", "SkillListList", "ItemListList"}
+            CType(GetType(PCDatas).GetField(cache, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(PCDatas.getInstance), IDictionary).Clear()
+        Next
         GetType(ApplicationServices.ConsoleApplicationBase).GetProperty("InternalCommandLine", BindingFlags.Instance Or BindingFlags.NonPublic) _
             .SetValue(Global.draviTix.My.MyProject.Application, New ObjectModel.ReadOnlyCollection(Of String)(args))
         Dim frm As New Form1
@@ -65,6 +68,13 @@ Friend Module UI
     Function Loaded(ByVal tab As WebTabPage, ByVal url As String) As Boolean
         Return WaitFor(Function() Not tab.WebBrowser.IsBusy AndAlso tab.WebBrowser.Url IsNot Nothing AndAlso tab.WebBrowser.Url.AbsoluteUri = url)
     End Function
+
+    ''' <summary>
+    ''' Presses or releases a key on the X display, as the user's hand does.
+    ''' </summary>
+    Sub Key(ByVal upOrDown As String, ByVal keysym As String)
+        Process.Start("xdotool", "key" & upOrDown & " " & keysym).WaitForExit()
+    End Sub
 
     Function WaitFor(ByVal done As Func(Of Boolean), Optional ByVal seconds As Integer = 15) As Boolean
         Dim until As DateTime = DateTime.Now.AddSeconds(seconds)

@@ -103,13 +103,21 @@ Public Class Browser
         If m_Document.Url.StartsWith("http") Then
             Go(m_Document.Url)
         Else
-            Raise("LoadStarted", New LoadStartedEventArgs(m_Document.Url, ""))
-            Finish(m_Document.Url)
+            Reload(ReloadOption.None)
         End If
     End Sub
 
+    ''' <summary>
+    ''' WebBrowser.Refresh(), which Mono also calls on its own (as when a dialog closes), asks with
+    ''' None: the page, which never expires here, is only announced again.
+    ''' </summary>
     Public Sub Reload(ByVal opt As ReloadOption) Implements INavigation.Reload
-        Reload()
+        If opt <> ReloadOption.None Then
+            Reload()
+        Else
+            Raise("LoadStarted", New LoadStartedEventArgs(m_Document.Url, ""))
+            Finish(m_Document.Url)
+        End If
     End Sub
 
     ''' <summary>
