@@ -1,5 +1,7 @@
 ''' <summary>
-''' TabControl whose tabs can be put in a new order by dragging one onto another with the left button.
+''' TabControl whose tabs can be put in a new order: with SortTabDragDrop, a tab dragged with the left
+''' button and dropped on another tab takes that tab's place. The tab strip keeps the mouse while the
+''' button is down, so the drop is its own MouseUp.
 ''' </summary>
 Public Class TabControlEx
     Inherits TabControl
@@ -8,41 +10,29 @@ Public Class TabControlEx
 
     Public Property SortTabDragDrop As Boolean
 
+    Private Function TabAt(ByVal location As Point) As TabPage
+        For i As Integer = 0 To TabPages.Count - 1
+            If GetTabRect(i).Contains(location) Then Return TabPages(i)
+        Next
+        Return Nothing
+    End Function
+
     Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
-        m_DragTab = Nothing
-        If SortTabDragDrop AndAlso e.Button = MouseButtons.Left Then
-            For i As Integer = 0 To TabPages.Count - 1
-                If GetTabRect(i).Contains(e.Location) Then m_DragTab = TabPages(i)
-            Next
-        End If
+        m_DragTab = If(SortTabDragDrop AndAlso e.Button = MouseButtons.Left, TabAt(e.Location), Nothing)
         MyBase.OnMouseDown(e)
     End Sub
 
-    Protected Overrides Sub OnMouseMove(ByVal e As MouseEventArgs)
-        MyBase.OnMouseMove(e)
-        If m_DragTab IsNot Nothing AndAlso e.Button = MouseButtons.Left AndAlso Not GetTabRect(TabPages.IndexOf(m_DragTab)).Contains(e.Location) Then
-            DoDragDrop(m_DragTab, DragDropEffects.Move)
-            m_DragTab = Nothing
+    Protected Overrides Sub OnMouseUp(ByVal e As MouseEventArgs)
+        Dim dragged As TabPage = m_DragTab
+        Dim target As TabPage = TabAt(e.Location)
+        m_DragTab = Nothing
+        If dragged IsNot Nothing AndAlso e.Button = MouseButtons.Left AndAlso target IsNot Nothing AndAlso target IsNot dragged Then
+            Dim index As Integer = TabPages.IndexOf(target)
+            TabPages.Remove(dragged)
+            TabPages.Insert(index, dragged)
+            SelectedTab = dragged
         End If
-    End Sub
-
-    Protected Overrides Sub OnDragOver(ByVal e As DragEventArgs)
-        MyBase.OnDragOver(e)
-        If m_DragTab IsNot Nothing Then e.Effect = DragDropEffects.Move
-    End Sub
-
-    Protected Overrides Sub OnDragDrop(ByVal e As DragEventArgs)
-        MyBase.OnDragDrop(e)
-        If m_DragTab Is Nothing Then Exit Sub
-        Dim pt As Point = PointToClient(New Point(e.X, e.Y))
-        For i As Integer = 0 To TabPages.Count - 1
-            If GetTabRect(i).Contains(pt) AndAlso TabPages(i) IsNot m_DragTab Then
-                TabPages.Remove(m_DragTab)
-                TabPages.Insert(i, m_DragTab)
-                SelectedTab = m_DragTab
-                Exit For
-            End If
-        Next
+        MyBase.OnMouseUp(e)
     End Sub
 End Class
 

@@ -42,8 +42,7 @@ Public Class TabTests
 
             ' The first tab, taken with the left button, is dropped on the second.
             ClickTab(frm, 0, MouseButtons.Left, "OnMouseDown")
-            Dim drop As Point = frm.TabControl1.PointToScreen(Center(frm, 1))
-            Fire(frm.TabControl1, "OnDragDrop", New DragEventArgs(New DataObject(first), 1, drop.X, drop.Y, DragDropEffects.Move, DragDropEffects.Move))
+            ClickTab(frm, 1, MouseButtons.Left, "OnMouseUp")
             Assert.Same(second, frm.TabControl1.TabPages(0))
             Assert.Same(first, frm.TabControl1.TabPages(1))
         Finally
