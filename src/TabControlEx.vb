@@ -1,12 +1,14 @@
 ''' <summary>
 ''' TabControl whose tabs can be put in a new order: with SortTabDragDrop, a tab dragged with the left
 ''' button and dropped on another tab takes that tab's place. The tab strip keeps the mouse while the
-''' button is down, so the drop is its own MouseUp.
+''' button is down, so the drop is its own MouseUp; a click, released where it was pressed, moves nothing
+''' even when its handlers add tabs under the pointer.
 ''' </summary>
 Public Class TabControlEx
     Inherits TabControl
 
     Private m_DragTab As TabPage
+    Private m_DragRect As Rectangle
 
     Public Property SortTabDragDrop As Boolean
 
@@ -19,6 +21,7 @@ Public Class TabControlEx
 
     Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
         m_DragTab = If(SortTabDragDrop AndAlso e.Button = MouseButtons.Left, TabAt(e.Location), Nothing)
+        If m_DragTab IsNot Nothing Then m_DragRect = GetTabRect(TabPages.IndexOf(m_DragTab))
         MyBase.OnMouseDown(e)
     End Sub
 
@@ -26,7 +29,7 @@ Public Class TabControlEx
         Dim dragged As TabPage = m_DragTab
         Dim target As TabPage = TabAt(e.Location)
         m_DragTab = Nothing
-        If dragged IsNot Nothing AndAlso e.Button = MouseButtons.Left AndAlso target IsNot Nothing AndAlso target IsNot dragged Then
+        If dragged IsNot Nothing AndAlso e.Button = MouseButtons.Left AndAlso target IsNot Nothing AndAlso target IsNot dragged AndAlso Not m_DragRect.Contains(e.Location) Then
             Dim index As Integer = TabPages.IndexOf(target)
             TabPages.Remove(dragged)
             TabPages.Insert(index, dragged)

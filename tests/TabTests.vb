@@ -5,9 +5,15 @@ Public Class TabTests
         Return New Point(r.X + r.Width \ 2, r.Y + r.Height \ 2)
     End Function
 
-    Private Shared Sub ClickTab(ByVal frm As Form1, ByVal index As Integer, ByVal button As MouseButtons, Optional ByVal onEvent As String = "OnMouseClick")
+    ''' <summary>
+    ''' Fires the given mouse events at the tab's centre; none given, a click in WinForms' order.
+    ''' </summary>
+    Private Shared Sub ClickTab(ByVal frm As Form1, ByVal index As Integer, ByVal button As MouseButtons, ByVal ParamArray onEvents() As String)
         Dim p As Point = Center(frm, index)
-        Fire(frm.TabControl1, onEvent, New MouseEventArgs(button, 1, p.X, p.Y, 0))
+        If onEvents.Length = 0 Then onEvents = {"OnMouseDown", "OnMouseClick", "OnMouseUp"}
+        For Each onEvent As String In onEvents
+            Fire(frm.TabControl1, onEvent, New MouseEventArgs(button, 1, p.X, p.Y, 0))
+        Next
     End Sub
 
     <Fact>
@@ -15,8 +21,10 @@ Public Class TabTests
         Dim frm As Form1 = StartForm1()
         Try
             Dim tabs As TabControl.TabPageCollection = frm.TabControl1.TabPages
+            Dim plus As TabPage = tabs(1)
             ClickTab(frm, 1, MouseButtons.Left)
             Assert.Equal(3, tabs.Count)
+            Assert.Same(plus, tabs(2))
             Assert.Same(tabs(1), frm.TabControl1.SelectedTab)
             Assert.True(Loaded(frm.TabControl1.SelectedTab, "http://start.example/"))
             ClickTab(frm, 2, MouseButtons.Right)
