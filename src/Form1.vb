@@ -16,7 +16,7 @@ Public Class Form1
     ''' This reads key state at call time rather than from the event args. The bookmark handlers use
     ''' it to choose a new tab.
     ''' </summary>
-    Private Declare Function GetAsyncKeyState Lib "user32" (ByVal vKey As Long) As Integer
+    Private Declare Function GetAsyncKeyState Lib "user32" (ByVal vKey As Integer) As Short
 
 
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
@@ -144,8 +144,10 @@ Public Class Form1
                 bm.Categoly = dlg.FavFolder
             Else
                 ' On cancel the new row is never added, so the table is unchanged.
+                dlg.Dispose()
                 Exit Sub
             End If
+            dlg.Dispose()
 
             'お気に入り追加
             m_PCDatas.BookMark.AddBookMarkRow(bm)
@@ -291,7 +293,7 @@ Public Class Form1
                     If cbURL.Text.Contains("http://") Or cbURL.Text.Contains("https://") Then
                         TabControl1.SelectedTab.WebBrowser.Navigate(cbURL.Text)
                     Else
-                        TabControl1.SelectedTab.WebBrowser.Navigate("https://www.google.co.jp/search?q=" & cbURL.Text)
+                        TabControl1.SelectedTab.WebBrowser.Navigate("https://www.google.co.jp/search?q=" & Uri.EscapeDataString(cbURL.Text))
                     End If
             End Select
         Catch ex As Exception
@@ -882,7 +884,8 @@ Public Class Form1
             Eno = pcr.Eno
             num = pcr.Num
             Chrname = pcr.Name
-            ' The Finally below re-enables the button on this exit and on exceptions.
+            ' The Finally below hides the picture and re-enables the button on this exit and on
+            ' exceptions.
             If Eno = 0 Then
                 Exit Sub
             End If
@@ -1021,18 +1024,19 @@ Public Class Form1
             'データの再計算を行う
             m_PCDatas.CalcEq(pcd, True, False, "")
 
-            'ぴくちゃを非表示にする
-            PictureBox1.Visible = False
             Exit Sub
         Catch ex As Exception
 
         Finally
+            'ぴくちゃを非表示にする
+            PictureBox1.Visible = False
             btnExp.Enabled = True
         End Try
     End Sub
 
     Private Sub dgbPCData_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgbPCData.CellDoubleClick
-
+        ' A column header (row -1) holds no character.
+        If e.RowIndex < 0 Then Exit Sub
         Dim Eno As Integer = dgbPCData.Rows(e.RowIndex).Cells("Eno").Value
         'キャラクター情報を表示する
         Dim pcdetail As frmPCData
@@ -1041,6 +1045,7 @@ Public Class Form1
         If pcdetail.ShowDialog() = Windows.Forms.DialogResult.OK Then
             m_PCDatas.CalcEq(dgbPCData.DataSource, True, False, "")
         End If
+        pcdetail.Dispose()
     End Sub
 
 End Class

@@ -23,6 +23,10 @@ Partial Public Class PCDatas
                     t_Enemys.Add(eStr)
                 Next
 
+                ' A row without a gift list gives and takes gifts as one with an empty list.
+                For Each t_Row As PCDatas.PCDataRow In tmpPCData.Select("GiftList IS NULL")
+                    t_Row.GiftList = ""
+                Next
                 For Each t_Row As PCDatas.PCDataRow In tmpPCData
                     Dim t_LimitFlg As Boolean = False
                     If t_Enemys.Contains(t_Row.Eno) = True Then
@@ -160,8 +164,7 @@ Partial Public Class PCDatas
                 Next
                 Dim t_ffList As New Dictionary(Of String, Integer)
 
-                If IsGift = True Then
-                    If t_Row.IsGiftListNull = True Then Continue For
+                If IsGift = True AndAlso t_Row.IsGiftListNull = False Then
                     For Each t_GStr As String In t_Row.GiftList.Split("/"c)
                         '贈物
                         'Apddataの抽出
@@ -336,7 +339,7 @@ Partial Public Class PCDatas
                                                 If t_NotList(t_Record)(0) > 0 And t_ApdFile.UpVal > 0 Or t_NotList(t_Record)(0) < 0 And t_ApdFile.UpVal < 0 Then
                                                     't_NotList(t_Record)(0) が r
                                                     'プラス×プラス又はマイナス×マイナスは単純に足す
-                                                    t_NotList(t_Record)(1) += Math.Round(t_ApdFile.UpVal * CDbl(t_ApdFile.Turn) / t_NotList(t_Record)(1))
+                                                    t_NotList(t_Record)(1) += Math.Round(t_ApdFile.UpVal * CDbl(t_ApdFile.Turn) / t_NotList(t_Record)(0))
                                                 ElseIf t_NotList(t_Record)(0) > 0 And t_ApdFile.UpVal < 0 Or t_NotList(t_Record)(0) < 0 And t_ApdFile.UpVal > 0 Then
                                                     'プラス×マイナス又はマイナス×プラスは高い方を反転で引き継ぐ
                                                     If Math.Round((t_ApdFile.UpVal * CDbl(t_ApdFile.Turn) + (t_NotList(t_Record)(0) * t_NotList(t_Record)(1))) / t_ApdFile.UpVal) > 0 Then

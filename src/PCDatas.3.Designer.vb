@@ -27,7 +27,7 @@ Partial Public Class PCDatas
                     ETagInnerText = element.InnerText
 
                     For Each Kind In ETag
-                        KindArray = Regex.Matches(ETagInnerText, "(?:【)(?<EEKnd>..)(?<DelData>】.+" & Kind.Value & ")", RegexOptions.IgnoreCase + RegexOptions.Singleline)
+                        KindArray = Regex.Matches(ETagInnerText, "(?:【)(?<EEKnd>..)(?<DelData>】[^【]+" & Kind.Value & ")", RegexOptions.IgnoreCase + RegexOptions.Singleline)
 
                         For Each EKind As Match In KindArray
 

@@ -271,8 +271,8 @@ Partial Public Class PCDatas
                 End If
             Next
 
-            ' Add throws if this key already exists. The exception ends in the message box below.
-            ItemListList.Add(day & Chr(9) & ndr.Eno, itd)
+            ' A run that stopped before storing the character row may have cached this key already.
+            ItemListList(day & Chr(9) & ndr.Eno) = itd
 
             ' Add-ons are joined in slot order Wpn, Grd, Acc, Spc, each followed by "/". For
             ' example, Wpn "x","y" and Grd "z" give "x/y/z/".
@@ -340,7 +340,7 @@ Partial Public Class PCDatas
                 End If
             Next
 
-            SkillListList.Add(day & Chr(9) & ndr.Eno, SkillTable)
+            SkillListList(day & Chr(9) & ndr.Eno) = SkillTable
 
             Dim DC As Integer = 0
             For Each tn In doc.GetElementsByTagName("IMG")

@@ -99,12 +99,12 @@ Public Class WebTabControl
     End Sub
 
     Private Sub WebTabPage_WindowClosing(ByVal sender As Object, ByVal e As EventArgs)
-        ' This acts on the selected tab, not on sender. The first tab (index 0) is never closed
-        ' here.
-        If (Me.SelectedIndex > 0) Then
-            Dim webPage As TabPage = Me.SelectedTab
-            ' Moving the selection left before removing the page keeps a valid tab selected.
-            Me.SelectedIndex = Me.SelectedIndex - 1
+        ' This acts on the tab that asks to close, the sender. The first tab (index 0) is never
+        ' closed here.
+        Dim webPage As TabPage = CType(sender, TabPage)
+        If (Me.TabPages.IndexOf(webPage) > 0) Then
+            ' Moving the selection left before removing the selected page keeps a valid tab selected.
+            If webPage Is Me.SelectedTab Then Me.SelectedIndex = Me.SelectedIndex - 1
             Me.Controls.Remove(webPage)
             webPage.Dispose()
         End If
@@ -215,12 +215,13 @@ Public Class WebTabControl
         SetForm.Show() '显示窗体
         ' The page leaves the strip only after the new window has been given its address.
         Me.TabPages.Remove(mytapage) '关闭选项卡
+        mytapage.Dispose()
     End Sub
 #End Region
 
     Private Sub WebTabControl_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseWheel
         ' Focusing the document lets the wheel scroll the page rather than the strip.
-        If Not Me.SelectedTab.WebBrowser.Document.Focused Then Me.SelectedTab.WebBrowser.Document.Focus()
+        If Me.SelectedTab.WebBrowser.Document IsNot Nothing AndAlso Not Me.SelectedTab.WebBrowser.Document.Focused Then Me.SelectedTab.WebBrowser.Document.Focus()
     End Sub
 
     Private Sub WebTabControl_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.SelectedIndexChanged

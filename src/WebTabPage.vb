@@ -1,6 +1,6 @@
 ''' <summary>
 ''' One tab holding an ExWebBrowser2. It passes the browser's events up, and the sender is the
-''' browser, not the page.
+''' browser, not the page, save for WindowClosing, whose sender is the page.
 ''' </summary>
 Public Class WebTabPage
   Inherits TabPage
@@ -98,9 +98,8 @@ Public Class WebTabPage
     End Sub
 
     Private Sub btnClose_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnClose.Click
-        ' The sender here is the button. WebTabControl closes the selected tab whatever the sender
-        ' is.
-        RaiseEvent WindowClosing(sender, e)
+        ' The page itself is the sender, so that WebTabControl closes this tab.
+        RaiseEvent WindowClosing(Me, e)
     End Sub
     Private Sub WebBrowser_DocumentTitleChanged(ByVal sender As Object, ByVal e As EventArgs) Handles _WebBrowser.DocumentTitleChanged
         '网页标题加载完成时，更新标签栏内容
@@ -124,6 +123,6 @@ Public Class WebTabPage
     Private Sub WebBrowser_WindowClosing(ByVal sender As Object, ByVal e As EventArgs) Handles _WebBrowser.WindowClosing
         ' A page that closes its own window asks for the tab to close through the same event as
         ' the button.
-        RaiseEvent WindowClosing(sender, e)
+        RaiseEvent WindowClosing(Me, e)
     End Sub
 End Class

@@ -133,8 +133,9 @@ Public Class ButtonTests
     Public Sub ProficiencyCountsTheEquipmentOfEachDayAndRecalculates()
         Dim pc As PCDatas.PCDataRow = Proficiency("http://lisge.com/bridatia/r/k/k1.html")
         ' Days 1 to 4 from the archive and day 5 from the page: 剣 or 大剣 on four days, 魔盾 on
-        ' three, 装飾 on four; the other character's lines and 特殊 do not count.
-        Assert.Equal({4, 3, 4}, {pc.WExp, pc.GExp, pc.AExp})
+        ' three, 装飾 on three (day 1's accessory reads as 剣, as that day's weapon does); the other
+        ' character's lines and 特殊 do not count.
+        Assert.Equal({4, 3, 3}, {pc.WExp, pc.GExp, pc.AExp})
         ' The weapon's cap falls to 3 * 5 + 4 ^ 1.6 = 24.
         Assert.Equal("24", pc.CWpn)
     End Sub

@@ -54,4 +54,24 @@ Public Class CalcEqTests
         ' 見切 at once (100 * 1.1), then the turn gift 狩人 on the result (110 * 1.3).
         Assert.Equal(143, pc.ETEC)
     End Sub
+
+    <Fact>
+    Public Sub LimitedTurnGiftsOfOneSignAddTheirTurnsAtTheStoredRate()
+        Dim pc As PCDatas.PCDataRow = Character(New Object() {True, "狩人", "TEC", 0.3, "3"}, New Object() {True, "鷹目", "TEC", 0.1, "6"}, New Object() {True, "呪縛", "TEC", -0.3, "4"})
+        pc.GiftList = "狩人/鷹目/呪縛/"
+        PCDatas.getInstance.CalcEq(pc.Table, True, True, "")
+        ' 鷹目 adds 0.1 * 6 / 0.3 = 2 turns to 狩人's 3; 呪縛's 1.2 leaves 狩人 one turn of 0.3.
+        Assert.Equal(130, pc.ETEC)
+    End Sub
+
+    <Fact>
+    Public Sub ACharacterWithoutAGiftListStillGetsItsAddOns()
+        Dim pc As PCDatas.PCDataRow = Character(New Object() {False, "攻撃", "STR", 0.1, "0"})
+        pc.ApdName = "攻撃/"
+        pc.SetGiftListNull()
+        PCDatas.getInstance.CalcEq(pc.Table, True, False, "")
+        Assert.Equal(110, pc.ESTR)
+        PCDatas.getInstance.CalcEq(pc.Table, True, True, "")
+        Assert.Equal(110, pc.ESTR)
+    End Sub
 End Class

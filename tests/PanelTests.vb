@@ -51,6 +51,32 @@ Public Class PanelTests
     End Sub
 
     <Fact>
+    Public Sub APageWithAnEnoButNoCharacterCanBeOpenedAgain()
+        Dim frm As Form1 = StartForm1()
+        ' Error boxes of GetPCDatas are counted and answered; the page stores no row on either visit.
+        Dim boxes As Integer = 0
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   For Each box As Form In Application.OpenForms.OfType(Of Form)().Where(Function(f) f.Modal).ToArray
+                                       boxes += 1
+                                       box.DialogResult = DialogResult.OK
+                                   Next
+                               End Sub
+        timer.Start()
+        Try
+            For Each page As String In {"k3", "k1", "k3", "k2"}
+                frm.TabControl1.SelectedTab.WebBrowser.Navigate("http://lisge.com/bridatia/r/k/" & page & ".html")
+                Assert.True(Loaded(frm.TabControl1.SelectedTab, "http://lisge.com/bridatia/r/k/" & page & ".html"))
+            Next
+            Character(frm, 2)
+            Assert.Equal(0, boxes)
+        Finally
+            timer.Dispose()
+            frm.Close()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub DetailDialogOkRecalculatesAndCancelDoesNot()
         Dim frm As Form1 = StartForm1("http://lisge.com/bridatia/r/k/k2.html")
         Try

@@ -31,6 +31,17 @@ Public Class TabTests
             Assert.Equal(3, tabs.Count)
             ClickTab(frm, 1, MouseButtons.Right)
             Assert.Equal(2, tabs.Count)
+
+            ' A tab that asks to close is the one that goes, selected or not.
+            Dim kept As WebTabPage = frm.TabControl1.AddNewWebTabPage
+            frm.TabControl1.AddNewWebTabPage.Close()
+            frm.TabControl1.AddNewWebTabPage()
+            frm.TabControl1.SelectedTab = kept
+            CType(tabs(2), WebTabPage).Close()
+            Assert.Equal({tabs(0), kept, plus}, tabs.Cast(Of TabPage))
+            Assert.Same(kept, frm.TabControl1.SelectedTab)
+            ' The wheel over the strip while the selected tab has no page yet.
+            Fire(frm.TabControl1, "OnMouseWheel", New MouseEventArgs(MouseButtons.None, 0, 5, 5, -120))
         Finally
             frm.Close()
         End Try

@@ -5,7 +5,7 @@
 #include <X11/Xlib.h>
 #include <X11/keysym.h>
 
-static KeySym keysym_of(long long vkey)
+static KeySym keysym_of(int vkey)
 {
     switch (vkey) {
     case 0xA0: return XK_Shift_L;
@@ -17,7 +17,7 @@ static KeySym keysym_of(long long vkey)
 }
 
 /* The high bit set while the key is down, as user32 answers; 0 when it is up or unknown. */
-int GetAsyncKeyState(long long vkey)
+short GetAsyncKeyState(int vkey)
 {
     KeySym sym = keysym_of(vkey);
     Display *display = XOpenDisplay(NULL);
@@ -30,5 +30,5 @@ int GetAsyncKeyState(long long vkey)
     }
     if (display != NULL)
         XCloseDisplay(display);
-    return down ? 0x8000 : 0;
+    return down ? (short)0x8000 : 0;
 }
