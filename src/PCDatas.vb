@@ -489,4 +489,73 @@ Partial Public Class PCDatas
         End Try
     End Sub
 
+    Public Function GetEq(ByVal Name As String, ByVal fightDiv As HtmlElement, ByVal EquipDic As Dictionary(Of String, List(Of String))) As String
+        Try
+            For Each element As HtmlElement In fightDiv.GetElementsByTagName("I")
+                ' IタグのclassNameが記録したPC名と一致すればIタグ内を解析
+                If (element.GetAttribute("className") = "W3B" Or element.GetAttribute("className") = "R3B") AndAlso element.InnerText.Contains(Name + " は以下を装備！") Then
+                    ' 自分の装備に置換
+                    Name = element.InnerText.Replace(" は以下を装備！", "")
+
+                    element = element.NextSibling.NextSibling
+
+                    ' 【種別】を特定する
+                    Dim Kind As Match
+                    Dim KindArray As MatchCollection
+                    Dim DelData, EEKnd As String
+
+                    Dim ETag As MatchCollection = Regex.Matches(element.InnerText, "(?<EData>（ .?. / [\d-]+ / (...?.?\d?|-) / (...?.?\d?|-) / (...?.?\d?|-) ）)", RegexOptions.IgnoreCase + RegexOptions.Singleline)
+
+                    Dim ETagInnerText As String
+                    ETagInnerText = element.InnerText
+
+                    For Each Kind In ETag
+                        KindArray = Regex.Matches(ETagInnerText, "(?:【)(?<EEKnd>..)(?<DelData>】[^【]+" & Kind.Value & ")", RegexOptions.IgnoreCase + RegexOptions.Singleline)
+
+                        For Each EKind As Match In KindArray
+
+                            EEKnd = EKind.Groups.Item("EEKnd").Value
+                            Dim Junp As String = Kind.Value
+                            Dim StArray() As String = Junp.Split("/")
+                            Dim LevelP As String = Mid(StArray(0), 3, StArray(0).Length - 3)
+                            Dim Param As String = StArray(1).Trim
+                            DelData = EKind.Groups.Item("DelData").Value
+
+                            ETagInnerText = ETagInnerText.Replace("【" & EEKnd & DelData, "")
+                            Dim MyPC As String = ""
+                            ' EEKnd
+                            Select Case EEKnd
+                                Case "武具"
+                                    MyPC = "Wpn"
+                                Case "防具"
+                                    MyPC = "Grd"
+                                Case "装飾"
+                                    MyPC = "Acc"
+                                Case "特殊"
+                                    MyPC = "Spc"
+                            End Select
+
+                            '装備の辞書なし
+                            If Not EquipDic.ContainsKey(EEKnd) Then
+                                '作る
+                                Dim list As New List(Of String)
+                                EquipDic.Add(EEKnd, list)
+                            End If
+
+                            Select Case EEKnd
+                                Case "特殊"
+                                Case Else
+                                    EquipDic.Item(EEKnd).Add(LevelP)
+                            End Select
+                        Next
+                    Next
+                    Exit For
+                End If
+            Next
+            Return Name
+        Catch ex As Exception
+            Throw ex
+        End Try
+    End Function
+
 End Class

@@ -7,290 +7,6 @@ Partial Public Class PCDatas
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
-    <Global.System.Serializable(),  _
-     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema"),  _
-     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
-    Public Class SkillListDataTable
-        Inherits Global.System.Data.DataTable
-        Implements Global.System.Collections.IEnumerable
-        
-        Private columnスキル名 As Global.System.Data.DataColumn
-        
-        Private columnSP As Global.System.Data.DataColumn
-        
-        Private _columnSP___ As Global.System.Data.DataColumn
-        
-        Private columnギフト As Global.System.Data.DataColumn
-        
-        Private columnGP As Global.System.Data.DataColumn
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Sub New()
-            MyBase.New
-            Me.TableName = "SkillList"
-            Me.BeginInit
-            Me.InitClass
-            Me.EndInit
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property スキル名Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnスキル名
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property SPColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnSP
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property _SP___Column() As Global.System.Data.DataColumn
-            Get
-                Return Me._columnSP___
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property ギフトColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnギフト
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property GPColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnGP
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As SkillListRow
-            Get
-                Return CType(Me.Rows(index),SkillListRow)
-            End Get
-        End Property
-        
-        Public Event SkillListRowChanging As SkillListRowChangeEventHandler
-        
-        Public Event SkillListRowChanged As SkillListRowChangeEventHandler
-        
-        Public Event SkillListRowDeleting As SkillListRowChangeEventHandler
-        
-        Public Event SkillListRowDeleted As SkillListRowChangeEventHandler
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Overloads Sub AddSkillListRow(ByVal row As SkillListRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Overloads Function AddSkillListRow(ByVal スキル名 As String, ByVal SP As Integer, ByVal _SP___ As String, ByVal ギフト As String, ByVal GP As Integer) As SkillListRow
-            Dim rowSkillListRow As SkillListRow = CType(Me.NewRow,SkillListRow)
-            Dim columnValuesArray() As Object = New Object() {スキル名, SP, _SP___, ギフト, GP}
-            rowSkillListRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowSkillListRow)
-            Return rowSkillListRow
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
-            Return Me.Rows.GetEnumerator
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As SkillListDataTable = CType(MyBase.Clone,SkillListDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New SkillListDataTable
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Friend Sub InitVars()
-            Me.columnスキル名 = MyBase.Columns("スキル名")
-            Me.columnSP = MyBase.Columns("SP")
-            Me._columnSP___ = MyBase.Columns("SP(%)")
-            Me.columnギフト = MyBase.Columns("ギフト")
-            Me.columnGP = MyBase.Columns("GP")
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Private Sub InitClass()
-            Me.columnスキル名 = New Global.System.Data.DataColumn("スキル名", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnスキル名)
-            Me.columnSP = New Global.System.Data.DataColumn("SP", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnSP)
-            Me._columnSP___ = New Global.System.Data.DataColumn("SP(%)", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me._columnSP___.ExtendedProperties.Add("Generator_ColumnVarNameInTable", "_columnSP___")
-            Me._columnSP___.ExtendedProperties.Add("Generator_UserColumnName", "SP(%)")
-            MyBase.Columns.Add(Me._columnSP___)
-            Me.columnギフト = New Global.System.Data.DataColumn("ギフト", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnギフト)
-            Me.columnGP = New Global.System.Data.DataColumn("GP", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnGP)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Function NewSkillListRow() As SkillListRow
-            Return CType(Me.NewRow,SkillListRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New SkillListRow(builder)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(SkillListRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            If (Not (Me.SkillListRowChangedEvent) Is Nothing) Then
-                RaiseEvent SkillListRowChanged(Me, New SkillListRowChangeEvent(CType(e.Row,SkillListRow), e.Action))
-            End If
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            If (Not (Me.SkillListRowChangingEvent) Is Nothing) Then
-                RaiseEvent SkillListRowChanging(Me, New SkillListRowChangeEvent(CType(e.Row,SkillListRow), e.Action))
-            End If
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            If (Not (Me.SkillListRowDeletedEvent) Is Nothing) Then
-                RaiseEvent SkillListRowDeleted(Me, New SkillListRowChangeEvent(CType(e.Row,SkillListRow), e.Action))
-            End If
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            If (Not (Me.SkillListRowDeletingEvent) Is Nothing) Then
-                RaiseEvent SkillListRowDeleting(Me, New SkillListRowChangeEvent(CType(e.Row,SkillListRow), e.Action))
-            End If
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Sub RemoveSkillListRow(ByVal row As SkillListRow)
-            Me.Rows.Remove(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
-            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType
-            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence
-            Dim ds As PCDatas = New PCDatas
-            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
-            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
-            any1.MinOccurs = New Decimal(0)
-            any1.MaxOccurs = Decimal.MaxValue
-            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
-            sequence.Items.Add(any1)
-            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
-            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
-            any2.MinOccurs = New Decimal(1)
-            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
-            sequence.Items.Add(any2)
-            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
-            attribute1.Name = "namespace"
-            attribute1.FixedValue = ds.Namespace
-            type.Attributes.Add(attribute1)
-            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
-            attribute2.Name = "tableTypeName"
-            attribute2.FixedValue = "SkillListDataTable"
-            type.Attributes.Add(attribute2)
-            type.Particle = sequence
-            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
-            If xs.Contains(dsSchema.TargetNamespace) Then
-                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
-                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
-                Try 
-                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
-                    dsSchema.Write(s1)
-                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
-                    Do While schemas.MoveNext
-                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
-                        s2.SetLength(0)
-                        schema.Write(s2)
-                        If (s1.Length = s2.Length) Then
-                            s1.Position = 0
-                            s2.Position = 0
-                            
-                            Do While ((s1.Position <> s1.Length)  _
-                                        AndAlso (s1.ReadByte = s2.ReadByte))
-                                
-                                
-                            Loop
-                            If (s1.Position = s1.Length) Then
-                                Return type
-                            End If
-                        End If
-                        
-                    Loop
-                Finally
-                    If (Not (s1) Is Nothing) Then
-                        s1.Close
-                    End If
-                    If (Not (s2) Is Nothing) Then
-                        s2.Close
-                    End If
-                End Try
-            End If
-            xs.Add(dsSchema)
-            Return type
-        End Function
-    End Class
-    
-    '''<summary>
-    '''Represents the strongly named DataTable class.
-    '''</summary>
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
      Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
@@ -599,41 +315,204 @@ Partial Public Class PCDatas
     '''Represents strongly named DataRow class.
     '''</summary>
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
-    Partial Public Class PCDataRow
+    Public Class ItemListRow
         Inherits Global.System.Data.DataRow
         
-        Private tablePCData As PCDataDataTable
+        Private tableItemList As ItemListDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
-            Me.tablePCData = CType(Me.Table,PCDataDataTable)
+            Me.tableItemList = CType(Me.Table,ItemListDataTable)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Property Eno() As Integer
+        Public Property No() As Integer
             Get
-                Return CType(Me(Me.tablePCData.EnoColumn),Integer)
+                Return CType(Me(Me.tableItemList.NoColumn),Integer)
             End Get
             Set
-                Me(Me.tablePCData.EnoColumn) = value
+                Me(Me.tableItemList.NoColumn) = value
             End Set
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Property Name() As String
+        Public Property アイテム名() As String
             Get
                 Try 
-                    Return CType(Me(Me.tablePCData.NameColumn),String)
+                    Return CType(Me(Me.tableItemList.アイテム名Column),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'PCData' にある列 'Name' の値は DBNull です。", e)
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'ItemList' にある列 'アイテム名' の値は DBNull です。", e)
                 End Try
             End Get
             Set
-                Me(Me.tablePCData.NameColumn) = value
+                Me(Me.tableItemList.アイテム名Column) = value
             End Set
         End Property
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property 種類() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableItemList.種類Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'ItemList' にある列 '種類' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableItemList.種類Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property 強さ() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableItemList.強さColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'ItemList' にある列 '強さ' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableItemList.強さColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property 付加1() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableItemList.付加1Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'ItemList' にある列 '付加1' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableItemList.付加1Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property 付加2() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableItemList.付加2Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'ItemList' にある列 '付加2' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableItemList.付加2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property 付加3() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableItemList.付加3Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'ItemList' にある列 '付加3' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableItemList.付加3Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Isアイテム名Null() As Boolean
+            Return Me.IsNull(Me.tableItemList.アイテム名Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Setアイテム名Null()
+            Me(Me.tableItemList.アイテム名Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Is種類Null() As Boolean
+            Return Me.IsNull(Me.tableItemList.種類Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Set種類Null()
+            Me(Me.tableItemList.種類Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Is強さNull() As Boolean
+            Return Me.IsNull(Me.tableItemList.強さColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Set強さNull()
+            Me(Me.tableItemList.強さColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Is付加1Null() As Boolean
+            Return Me.IsNull(Me.tableItemList.付加1Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Set付加1Null()
+            Me(Me.tableItemList.付加1Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Is付加2Null() As Boolean
+            Return Me.IsNull(Me.tableItemList.付加2Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Set付加2Null()
+            Me(Me.tableItemList.付加2Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Is付加3Null() As Boolean
+            Return Me.IsNull(Me.tableItemList.付加3Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Set付加3Null()
+            Me(Me.tableItemList.付加3Column) = Global.System.Convert.DBNull
+        End Sub
     End Class
     
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Class ItemListRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As ItemListRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New(ByVal row As ItemListRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Row() As ItemListRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+    
+    Public Delegate Sub ItemListRowChangeEventHandler(ByVal sender As Object, ByVal e As ItemListRowChangeEvent)
 End Class

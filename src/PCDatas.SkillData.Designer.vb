@@ -1,3 +1,6 @@
+Option Strict Off
+Option Explicit On
+
 Partial Public Class PCDatas
     Inherits Global.System.Data.DataSet
     
@@ -440,221 +443,461 @@ Partial Public Class PCDatas
     End Class
     
     '''<summary>
-    '''Represents the strongly named DataTable class.
+    '''Represents strongly named DataRow class.
     '''</summary>
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
-     Global.System.Serializable(),  _
-     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Partial Public Class EmbDataDataTable
-        Inherits Global.System.Data.DataTable
-        Implements Global.System.Collections.IEnumerable
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Partial Public Class SkillDataRow
+        Inherits Global.System.Data.DataRow
         
-        Private columnEmbryo As Global.System.Data.DataColumn
-        
-        Private columnMethod As Global.System.Data.DataColumn
-        
-        Private columnLv As Global.System.Data.DataColumn
-        
-        Private columnSkillName As Global.System.Data.DataColumn
-        
-        Private columnSP As Global.System.Data.DataColumn
-        
-        Private columnGift As Global.System.Data.DataColumn
+        Private tableSkillData As SkillDataDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Sub New()
-            MyBase.New
-            Me.TableName = "EmbData"
-            Me.BeginInit
-            Me.InitClass
-            Me.EndInit
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableSkillData = CType(Me.Table,SkillDataDataTable)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property EmbryoColumn() As Global.System.Data.DataColumn
+        Public Property Eno() As Integer
             Get
-                Return Me.columnEmbryo
+                Try 
+                    Return CType(Me(Me.tableSkillData.EnoColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'SkillData' にある列 'Eno' の値は DBNull です。", e)
+                End Try
             End Get
+            Set
+                Me(Me.tableSkillData.EnoColumn) = value
+            End Set
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property MethodColumn() As Global.System.Data.DataColumn
+        Public Property SkillName() As String
             Get
-                Return Me.columnMethod
+                Try 
+                    Return CType(Me(Me.tableSkillData.SkillNameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'SkillData' にある列 'SkillName' の値は DBNull です。", e)
+                End Try
             End Get
+            Set
+                Me(Me.tableSkillData.SkillNameColumn) = value
+            End Set
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property LvColumn() As Global.System.Data.DataColumn
+        Public Property ele() As String
             Get
-                Return Me.columnLv
+                Try 
+                    Return CType(Me(Me.tableSkillData.eleColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'SkillData' にある列 'ele' の値は DBNull です。", e)
+                End Try
             End Get
+            Set
+                Me(Me.tableSkillData.eleColumn) = value
+            End Set
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property SkillNameColumn() As Global.System.Data.DataColumn
+        Public Property SkillCnt() As Integer
             Get
-                Return Me.columnSkillName
+                Try 
+                    Return CType(Me(Me.tableSkillData.SkillCntColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'SkillData' にある列 'SkillCnt' の値は DBNull です。", e)
+                End Try
             End Get
+            Set
+                Me(Me.tableSkillData.SkillCntColumn) = value
+            End Set
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property SPColumn() As Global.System.Data.DataColumn
+        Public Property Critical() As Integer
             Get
-                Return Me.columnSP
+                Try 
+                    Return CType(Me(Me.tableSkillData.CriticalColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'SkillData' にある列 'Critical' の値は DBNull です。", e)
+                End Try
             End Get
+            Set
+                Me(Me.tableSkillData.CriticalColumn) = value
+            End Set
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property GiftColumn() As Global.System.Data.DataColumn
+        Public Property tokusei() As Boolean
             Get
-                Return Me.columnGift
+                Try 
+                    Return CType(Me(Me.tableSkillData.tokuseiColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'SkillData' にある列 'tokusei' の値は DBNull です。", e)
+                End Try
             End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
+            Set
+                Me(Me.tableSkillData.tokuseiColumn) = value
+            End Set
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As EmbDataRow
+        Public Property kyouka() As Boolean
             Get
-                Return CType(Me.Rows(index),EmbDataRow)
+                Try 
+                    Return CType(Me(Me.tableSkillData.kyoukaColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'SkillData' にある列 'kyouka' の値は DBNull です。", e)
+                End Try
             End Get
+            Set
+                Me(Me.tableSkillData.kyoukaColumn) = value
+            End Set
         End Property
         
-        Public Event EmbDataRowChanging As EmbDataRowChangeEventHandler
-        
-        Public Event EmbDataRowChanged As EmbDataRowChangeEventHandler
-        
-        Public Event EmbDataRowDeleting As EmbDataRowChangeEventHandler
-        
-        Public Event EmbDataRowDeleted As EmbDataRowChangeEventHandler
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Buff() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableSkillData.BuffColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'SkillData' にある列 'Buff' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableSkillData.BuffColumn) = value
+            End Set
+        End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Overloads Sub AddEmbDataRow(ByVal row As EmbDataRow)
-            Me.Rows.Add(row)
-        End Sub
+        Public Property TBuff() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableSkillData.TBuffColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'SkillData' にある列 'TBuff' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableSkillData.TBuffColumn) = value
+            End Set
+        End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Overloads Function AddEmbDataRow(ByVal Embryo As String, ByVal Method As String, ByVal Lv As Short, ByVal SkillName As String, ByVal SP As Integer, ByVal Gift As String) As EmbDataRow
-            Dim rowEmbDataRow As EmbDataRow = CType(Me.NewRow,EmbDataRow)
-            Dim columnValuesArray() As Object = New Object() {Embryo, Method, Lv, SkillName, SP, Gift}
-            rowEmbDataRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowEmbDataRow)
-            Return rowEmbDataRow
+        Public Property DeBuff() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableSkillData.DeBuffColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'SkillData' にある列 'DeBuff' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableSkillData.DeBuffColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property TDeBuff() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableSkillData.TDeBuffColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'SkillData' にある列 'TDeBuff' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableSkillData.TDeBuffColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Damage() As Long
+            Get
+                Try 
+                    Return CType(Me(Me.tableSkillData.DamageColumn),Long)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'SkillData' にある列 'Damage' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableSkillData.DamageColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property RDamage() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tableSkillData.RDamageColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'SkillData' にある列 'RDamage' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableSkillData.RDamageColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property NDamage() As Long
+            Get
+                Try 
+                    Return CType(Me(Me.tableSkillData.NDamageColumn),Long)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'SkillData' にある列 'NDamage' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableSkillData.NDamageColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property 耐性() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableSkillData.耐性Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'SkillData' にある列 '耐性' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableSkillData.耐性Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property 守護() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableSkillData.守護Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'SkillData' にある列 '守護' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableSkillData.守護Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Rev() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tableSkillData.RevColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'SkillData' にある列 'Rev' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableSkillData.RevColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsEnoNull() As Boolean
+            Return Me.IsNull(Me.tableSkillData.EnoColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
-            Return Me.Rows.GetEnumerator
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As EmbDataDataTable = CType(MyBase.Clone,EmbDataDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New EmbDataDataTable()
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Friend Sub InitVars()
-            Me.columnEmbryo = MyBase.Columns("Embryo")
-            Me.columnMethod = MyBase.Columns("Method")
-            Me.columnLv = MyBase.Columns("Lv")
-            Me.columnSkillName = MyBase.Columns("SkillName")
-            Me.columnSP = MyBase.Columns("SP")
-            Me.columnGift = MyBase.Columns("Gift")
+        Public Sub SetEnoNull()
+            Me(Me.tableSkillData.EnoColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Private Sub InitClass()
-            Me.columnEmbryo = New Global.System.Data.DataColumn("Embryo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnEmbryo)
-            Me.columnMethod = New Global.System.Data.DataColumn("Method", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnMethod)
-            Me.columnLv = New Global.System.Data.DataColumn("Lv", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnLv)
-            Me.columnSkillName = New Global.System.Data.DataColumn("SkillName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnSkillName)
-            Me.columnSP = New Global.System.Data.DataColumn("SP", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnSP)
-            Me.columnGift = New Global.System.Data.DataColumn("Gift", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnGift)
-            Me.columnMethod.Caption = "Column1"
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Function NewEmbDataRow() As EmbDataRow
-            Return CType(Me.NewRow,EmbDataRow)
+        Public Function IsSkillNameNull() As Boolean
+            Return Me.IsNull(Me.tableSkillData.SkillNameColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New EmbDataRow(builder)
+        Public Sub SetSkillNameNull()
+            Me(Me.tableSkillData.SkillNameColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IseleNull() As Boolean
+            Return Me.IsNull(Me.tableSkillData.eleColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(EmbDataRow)
+        Public Sub SeteleNull()
+            Me(Me.tableSkillData.eleColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsSkillCntNull() As Boolean
+            Return Me.IsNull(Me.tableSkillData.SkillCntColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent EmbDataRowChanged(Me, New EmbDataRowChangeEvent(CType(e.Row,EmbDataRow), e.Action))
+        Public Sub SetSkillCntNull()
+            Me(Me.tableSkillData.SkillCntColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent EmbDataRowChanging(Me, New EmbDataRowChangeEvent(CType(e.Row,EmbDataRow), e.Action))
+        Public Function IsCriticalNull() As Boolean
+            Return Me.IsNull(Me.tableSkillData.CriticalColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetCriticalNull()
+            Me(Me.tableSkillData.CriticalColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent EmbDataRowDeleted(Me, New EmbDataRowChangeEvent(CType(e.Row,EmbDataRow), e.Action))
+        Public Function IstokuseiNull() As Boolean
+            Return Me.IsNull(Me.tableSkillData.tokuseiColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SettokuseiNull()
+            Me(Me.tableSkillData.tokuseiColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent EmbDataRowDeleting(Me, New EmbDataRowChangeEvent(CType(e.Row,EmbDataRow), e.Action))
+        Public Function IskyoukaNull() As Boolean
+            Return Me.IsNull(Me.tableSkillData.kyoukaColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetkyoukaNull()
+            Me(Me.tableSkillData.kyoukaColumn) = Global.System.Convert.DBNull
         End Sub
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsBuffNull() As Boolean
+            Return Me.IsNull(Me.tableSkillData.BuffColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetBuffNull()
+            Me(Me.tableSkillData.BuffColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsTBuffNull() As Boolean
+            Return Me.IsNull(Me.tableSkillData.TBuffColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetTBuffNull()
+            Me(Me.tableSkillData.TBuffColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsDeBuffNull() As Boolean
+            Return Me.IsNull(Me.tableSkillData.DeBuffColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetDeBuffNull()
+            Me(Me.tableSkillData.DeBuffColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsTDeBuffNull() As Boolean
+            Return Me.IsNull(Me.tableSkillData.TDeBuffColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetTDeBuffNull()
+            Me(Me.tableSkillData.TDeBuffColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsDamageNull() As Boolean
+            Return Me.IsNull(Me.tableSkillData.DamageColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetDamageNull()
+            Me(Me.tableSkillData.DamageColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsRDamageNull() As Boolean
+            Return Me.IsNull(Me.tableSkillData.RDamageColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetRDamageNull()
+            Me(Me.tableSkillData.RDamageColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsNDamageNull() As Boolean
+            Return Me.IsNull(Me.tableSkillData.NDamageColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetNDamageNull()
+            Me(Me.tableSkillData.NDamageColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Is耐性Null() As Boolean
+            Return Me.IsNull(Me.tableSkillData.耐性Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Set耐性Null()
+            Me(Me.tableSkillData.耐性Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Is守護Null() As Boolean
+            Return Me.IsNull(Me.tableSkillData.守護Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Set守護Null()
+            Me(Me.tableSkillData.守護Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsRevNull() As Boolean
+            Return Me.IsNull(Me.tableSkillData.RevColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetRevNull()
+            Me(Me.tableSkillData.RevColumn) = Global.System.Convert.DBNull
+        End Sub
     End Class
     
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Class SkillDataRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As SkillDataRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New(ByVal row As SkillDataRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Row() As SkillDataRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+    
+    Public Delegate Sub SkillDataRowChangeEventHandler(ByVal sender As Object, ByVal e As SkillDataRowChangeEvent)
 End Class
