@@ -353,7 +353,7 @@ Public Class Form1
     End Sub
 
 
-    Private Sub ComboBox1_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles cbEno.KeyDown
+    Private Sub cbEno_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles cbEno.KeyDown
         Try
             Select Case e.KeyValue
                 Case Keys.Enter
@@ -404,7 +404,7 @@ Public Class Form1
     ''' <summary>
     ''' Only the digits 0 to 9 and Backspace can be typed into the Eno box.
     ''' </summary>
-    Private Sub ComboBox1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles cbEno.KeyPress
+    Private Sub cbEno_KeyPress(sender As Object, e As KeyPressEventArgs) Handles cbEno.KeyPress
         If e.KeyChar < "0"c OrElse "9"c < e.KeyChar Then
             If e.KeyChar <> ControlChars.Back Then
                 e.Handled = True

@@ -520,13 +520,13 @@ Partial Public Class PCDatas
     
     Public Property dgbPCData() As DataGridView
         Get
-            Return Me.m_ndbPCData
+            Return Me.m_dgbPCData
         End Get
         Set(ByVal value As DataGridView)
-            Me.m_ndbPCData = value
+            Me.m_dgbPCData = value
         End Set
     End Property
-    Private m_ndbPCData As DataGridView
+    Private m_dgbPCData As DataGridView
     
     Public Property dgbItemList() As DataGridView
         Get

@@ -81,7 +81,7 @@ Partial Public Class PCDatas
             If PCDataList.ContainsKey(day & Chr(9) & ndr.Eno) Then
                 ' On this cached path the Num and *Name columns are not hidden, unlike the path
                 ' below.
-                m_ndbPCData.DataSource = PCDataList(day & Chr(9) & ndr.Eno)
+                m_dgbPCData.DataSource = PCDataList(day & Chr(9) & ndr.Eno)
                 m_dgbItemList.DataSource = ItemListList(day & Chr(9) & ndr.Eno)
                 m_dgbSkillList.DataSource = SkillListList(day & Chr(9) & ndr.Eno)
                 CalcEq(PCDataList(day & Chr(9) & ndr.Eno), True, False, "")
@@ -438,7 +438,7 @@ Partial Public Class PCDatas
 
             CalcEq(ndt, True, False, ndr.Eno)
 
-            m_ndbPCData.DataSource = PCDataList(day & Chr(9) & ndr.Eno)
+            m_dgbPCData.DataSource = PCDataList(day & Chr(9) & ndr.Eno)
             m_dgbItemList.DataSource = ItemListList(day & Chr(9) & ndr.Eno)
             m_dgbSkillList.DataSource = SkillListList(day & Chr(9) & ndr.Eno)
 

@@ -80,10 +80,10 @@ Public Class WebTabControl
 
         ' Pages made here get null m_WB, m_cbURL and m_Pic, because the setters cannot have run
         ' yet.
-        Me.AddNewWebTabPage2() '建立第一个网页
+        Me.AppendNewWebTabPage() '建立第一个网页
         ' The second page stays last and serves as the "+" tab. AddNewWebTabPage relies on there
         ' being at least one page.
-        Me.AddNewWebTabPage2() '建立第二个网页，作菜单用
+        Me.AppendNewWebTabPage() '建立第二个网页，作菜单用
     End Sub
 
     Private Sub WebTabPage_NewWindow2(ByVal sender As Object, ByVal e As WebBrowserNewWindow2EventArgs)
@@ -139,7 +139,7 @@ Public Class WebTabControl
 
         Return webPage
     End Function
-    Private Function AddNewWebTabPage2() As WebTabPage
+    Private Function AppendNewWebTabPage() As WebTabPage
         Dim webPage As WebTabPage = New WebTabPage(m_WB, m_cbURL, m_Pic)
         AddHandler webPage.NewWindow2, AddressOf WebTabPage_NewWindow2
         AddHandler webPage.DocumentCompleted, AddressOf WebTabPage_DocumentCompleted
