@@ -223,7 +223,7 @@ Public Class Form1
             Dim tms As ToolStripItem = e.ClickedItem
 
             '←ShiftキーorCtrlキーが押されていれば、新しいタブで開く
-            If (GetAsyncKeyState(&HA2) Or GetAsyncKeyState(&HA3)) Then
+            If (GetAsyncKeyState(Keys.LControlKey) Or GetAsyncKeyState(Keys.RControlKey)) Then
                 TabControl1.NewWindow()
                 TabControl1.SelectedTab.WebBrowser.Navigate(tms.Tag.ToString.Split(ControlChars.Tab)(0))
             Else
@@ -269,7 +269,7 @@ Public Class Form1
                         UpdateFav()
                     Else
                         '←ShiftキーorCtrlキーが押されていれば、新しいタブで開く
-                        If (GetAsyncKeyState(&HA2) Or GetAsyncKeyState(&HA3)) Then
+                        If (GetAsyncKeyState(Keys.LControlKey) Or GetAsyncKeyState(Keys.RControlKey)) Then
                             TabControl1.NewWindow()
                             TabControl1.SelectedTab.WebBrowser.Navigate(tms.Tag.ToString.Split(ControlChars.Tab)(0))
                         Else

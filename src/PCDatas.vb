@@ -68,23 +68,23 @@ Partial Public Class PCDatas
                 End If
             Next
 
-            If ndbList.ContainsKey(day & Chr(9) & ndr.Eno) Then
+            If ndbList.ContainsKey(day & vbTab & ndr.Eno) Then
                 ' Navigating first gives ndb2 a Document that OpenNew can replace.
                 ndb2.Navigate(New Uri("about:blank"))
                 Dim ndoc As HtmlDocument
                 ndoc = ndb2.Document.OpenNew(True)
-                ndoc.Write(ndbList(day & Chr(9) & ndr.Eno).DocumentText)
+                ndoc.Write(ndbList(day & vbTab & ndr.Eno).DocumentText)
                 ndb2.Refresh()
             End If
 
             '2014/09/07 順位を保存してデータがすでにある場合は処理を抜ける *S
-            If PCDataList.ContainsKey(day & Chr(9) & ndr.Eno) Then
+            If PCDataList.ContainsKey(day & vbTab & ndr.Eno) Then
                 ' On this cached path the Num and *Name columns are not hidden, unlike the path
                 ' below.
-                m_dgbPCData.DataSource = PCDataList(day & Chr(9) & ndr.Eno)
-                m_dgbItemList.DataSource = ItemListList(day & Chr(9) & ndr.Eno)
-                m_dgbSkillList.DataSource = SkillListList(day & Chr(9) & ndr.Eno)
-                CalcEq(PCDataList(day & Chr(9) & ndr.Eno), True, False, "")
+                m_dgbPCData.DataSource = PCDataList(day & vbTab & ndr.Eno)
+                m_dgbItemList.DataSource = ItemListList(day & vbTab & ndr.Eno)
+                m_dgbSkillList.DataSource = SkillListList(day & vbTab & ndr.Eno)
+                CalcEq(PCDataList(day & vbTab & ndr.Eno), True, False, "")
 
                 dgbPCData.Columns("MHP").Visible = False
                 dgbPCData.Columns("MSP").Visible = False
@@ -272,7 +272,7 @@ Partial Public Class PCDatas
             Next
 
             ' A run that stopped before storing the character row may have cached this key already.
-            ItemListList(day & Chr(9) & ndr.Eno) = itd
+            ItemListList(day & vbTab & ndr.Eno) = itd
 
             ' Add-ons are joined in slot order Wpn, Grd, Acc, Spc, each followed by "/". For
             ' example, Wpn "x","y" and Grd "z" give "x/y/z/".
@@ -340,7 +340,7 @@ Partial Public Class PCDatas
                 End If
             Next
 
-            SkillListList(day & Chr(9) & ndr.Eno) = SkillTable
+            SkillListList(day & vbTab & ndr.Eno) = SkillTable
 
             Dim DC As Integer = 0
             For Each tn In doc.GetElementsByTagName("IMG")
@@ -377,11 +377,11 @@ Partial Public Class PCDatas
 
 
             ndt.AddPCDataRow(ndr)
-            PCDataList.Add(day & Chr(9) & ndr.Eno, ndt)
+            PCDataList.Add(day & vbTab & ndr.Eno, ndt)
 
             Dim ndbc As New WebBrowser
 
-            If ndbList.ContainsKey(day & Chr(9) & ndr.Eno) = False Then
+            If ndbList.ContainsKey(day & vbTab & ndr.Eno) = False Then
                 For Each tn In doc.GetElementsByTagName("TABLE")
                     If tn.GetAttribute("className") = "BGB" Then
                         ndbc.Navigate(New Uri("about:blank"))
@@ -431,16 +431,16 @@ Partial Public Class PCDatas
 
                 ' The browser is kept so a later visit to the same key replays its DocumentText
                 ' into ndb2.
-                ndbList.Add(day & Chr(9) & ndr.Eno, ndbc)
+                ndbList.Add(day & vbTab & ndr.Eno, ndbc)
                 doc = Nothing
                 GC.Collect()
             End If
 
             CalcEq(ndt, True, False, ndr.Eno)
 
-            m_dgbPCData.DataSource = PCDataList(day & Chr(9) & ndr.Eno)
-            m_dgbItemList.DataSource = ItemListList(day & Chr(9) & ndr.Eno)
-            m_dgbSkillList.DataSource = SkillListList(day & Chr(9) & ndr.Eno)
+            m_dgbPCData.DataSource = PCDataList(day & vbTab & ndr.Eno)
+            m_dgbItemList.DataSource = ItemListList(day & vbTab & ndr.Eno)
+            m_dgbSkillList.DataSource = SkillListList(day & vbTab & ndr.Eno)
 
             dgbPCData.Columns("MHP").Visible = False
             dgbPCData.Columns("MSP").Visible = False
