@@ -76,12 +76,13 @@ Public Class WebTabPage
         ' Layout is suspended while the browser is added and docked, so it is laid out once.
         Me.SuspendLayout()
 
-        Dim btnClose As ToolStripButton = Me.btnClose
-        btnClose.Alignment = ToolStripItemAlignment.Right
-        btnClose.Overflow = ToolStripItemOverflow.Never
-        ' Marlett is a symbol font, so this text shows as a glyph rather than a letter.
-        btnClose.Font = New Font("Marlett", 9)
-        btnClose.Text = "r"
+        With Me.btnClose
+            .Alignment = ToolStripItemAlignment.Right
+            .Overflow = ToolStripItemOverflow.Never
+            ' Marlett is a symbol font, so this text shows as a glyph rather than a letter.
+            .Font = New Font("Marlett", 9)
+            .Text = "r"
+        End With
 
         Me.Controls.Add(Me._WebBrowser) 'ExWebBrowser2，加入至选项卡中用作
         Me._WebBrowser.Dock = DockStyle.Fill

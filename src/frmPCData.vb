@@ -18,7 +18,7 @@ Public Class frmPCData
     Private Sub btnOK_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnOK.Click
         Try
             For Each r As DataGridViewRow In dgvPCData.Rows
-                Dim value As String = CStr(r.Cells(1).Value & "")
+                Dim value As String = r.Cells(1).Value & ""
                 If value = m_Row(r.Index).ToString Then Continue For
                 m_Row(r.Index) = IIf(value = "", DBNull.Value, value)
             Next
